@@ -1,6 +1,6 @@
 Imports System.IO
 Public Class windcor
-    Public wd As Single, t1, t2, t3 As String
+    Public wd, wcor As Single, t1, t2, t3 As String
     Public n1, n2, n3, n4, n5, n6, n7, n8, n9, n10, n11 As Single
 
     Private Sub windcor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
