@@ -6,26 +6,29 @@ Public Class windcor
     Private Sub windcor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim fl = File.Open("wxsmini.txt", FileMode.Open)
         Dim sr As New StreamReader(fl)
-        n1 = sr.ReadLine
-        t1 = sr.ReadLine
-        t2 = sr.ReadLine
-        t3 = sr.ReadLine
-        n2 = sr.ReadLine
-        n3 = sr.ReadLine
-        n4 = sr.ReadLine
-        n5 = sr.ReadLine
-        n6 = sr.ReadLine
-        n7 = sr.ReadLine
-        n8 = sr.ReadLine
-        n9 = sr.ReadLine
-        n10 = sr.ReadLine
-        n11 = sr.ReadLine
-        wcor = sr.ReadLine
-        ' Values above 5 are taken as scaled up, so 145 becomes 14.5, then 1.45. Two passes undo
-        ' one or two extra digits.
-        If wcor > 5 Then wcor /= 10
-        If wcor > 5 Then wcor /= 10
-        sr.Close()
+        Try
+            n1 = sr.ReadLine
+            t1 = sr.ReadLine
+            t2 = sr.ReadLine
+            t3 = sr.ReadLine
+            n2 = sr.ReadLine
+            n3 = sr.ReadLine
+            n4 = sr.ReadLine
+            n5 = sr.ReadLine
+            n6 = sr.ReadLine
+            n7 = sr.ReadLine
+            n8 = sr.ReadLine
+            n9 = sr.ReadLine
+            n10 = sr.ReadLine
+            n11 = sr.ReadLine
+            wcor = sr.ReadLine
+            ' Values above 5 are taken as scaled up, so 145 becomes 14.5, then 1.45. Two passes undo
+            ' one or two extra digits.
+            If wcor > 5 Then wcor /= 10
+            If wcor > 5 Then wcor /= 10
+        Finally
+            sr.Close()
+        End Try
 
         ' This must fall within the bar's 11 to 100 range (multiplier 0.55 to 5.00), or setting
         ' Value throws.

@@ -41,6 +41,13 @@ Public Class windcorTests
         f.Close()
     End Sub
 
+    ' A line that is not a number fails the load, but must leave the file free for the save.
+    <Fact>
+    Public Sub OpeningABadLineLeavesTheFileFree()
+        Open("abc")
+        File.Open("wxsmini.txt", FileMode.Create).Close()
+    End Sub
+
     <Fact>
     Public Sub ScrollingMovesTheMultiplierInSteps()
         Dim f = Open("1.45")
